@@ -244,10 +244,16 @@ Public Class StoresDataSetTests
         Dim xs As New XmlSchemaSet()
         مخازنDataSet.GetTypedDataSetSchema(xs)
         مخازنDataSet.GetTypedDataSetSchema(xs)
+        مخازنDataSet.الاذنDataTable.GetTypedTableSchema(xs)
+        مخازنDataSet.الارصدة_الافتتاحيةDataTable.GetTypedTableSchema(xs)
+        مخازنDataSet.البلدDataTable.GetTypedTableSchema(xs)
+        مخازنDataSet.المخزنDataTable.GetTypedTableSchema(xs)
+        مخازنDataSet.الوحداتDataTable.GetTypedTableSchema(xs)
+        مخازنDataSet.بطاقة_الصنفDataTable.GetTypedTableSchema(xs)
+        مخازنDataSet._جدول_طلبات_الصرف_اصنافDataTable.GetTypedTableSchema(xs)
+        مخازنDataSet._جدول_مخازن___اصنافDataTable.GetTypedTableSchema(xs)
         مخازنDataSet.طلبات_الصرفDataTable.GetTypedTableSchema(xs)
         مخازنDataSet.كتلوج_الاصنافDataTable.GetTypedTableSchema(xs)
-        مخازنDataSet._جدول_مخازن___اصنافDataTable.GetTypedTableSchema(xs)
-        مخازنDataSet.الاذنDataTable.GetTypedTableSchema(xs)
         Assert.Equal(1, xs.Count)
     End Sub
 
